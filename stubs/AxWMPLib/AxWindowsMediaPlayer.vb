@@ -1,0 +1,85 @@
+' Stand-in for the Windows Media Player ActiveX control (AxWMPLib), which needs COM and Windows.
+' It plays nothing: play() only raises the events that the real player raises when a stream
+' starts, so the forms' own handlers run.
+Namespace AxWMPLib
+
+    Public Class _WMPOCXEvents_BufferingEvent
+        Public Sub New(ByVal start As Boolean)
+            Me.start = start
+        End Sub
+        Public start As Boolean
+    End Class
+
+    Public Class _WMPOCXEvents_DisconnectEvent
+        Public Sub New(ByVal result As Integer)
+            Me.result = result
+        End Sub
+        Public result As Integer
+    End Class
+
+    Public Class _WMPOCXEvents_MediaErrorEvent
+        Public Sub New(ByVal pMediaObject As Object)
+            Me.pMediaObject = pMediaObject
+        End Sub
+        Public pMediaObject As Object
+    End Class
+
+    Public Class _WMPOCXEvents_MediaChangeEvent
+        Public Sub New(ByVal item As Object)
+            Me.item = item
+        End Sub
+        Public item As Object
+    End Class
+
+    Public Class AxWindowsMediaPlayer
+        Inherits System.Windows.Forms.Control
+        Implements System.ComponentModel.ISupportInitialize
+
+        Public Event Buffering As EventHandler(Of _WMPOCXEvents_BufferingEvent)
+        Public Event Disconnect As EventHandler(Of _WMPOCXEvents_DisconnectEvent)
+        Public Event ErrorEvent As EventHandler
+        Public Event MediaError As EventHandler(Of _WMPOCXEvents_MediaErrorEvent)
+        Public Event MediaChange As EventHandler(Of _WMPOCXEvents_MediaChangeEvent)
+        Public Event StatusChange As EventHandler
+        Public Event PlayerReconnect As EventHandler
+
+        Public Property URL As String = ""
+        Public Property fullScreen As Boolean
+        Public Property OcxState As System.Windows.Forms.AxHost.State
+        Public ReadOnly Property Ctlcontrols As Controls
+
+        Public Sub New()
+            Ctlcontrols = New Controls(Me)
+        End Sub
+
+        Public Sub BeginInit() Implements System.ComponentModel.ISupportInitialize.BeginInit
+        End Sub
+
+        Public Sub EndInit() Implements System.ComponentModel.ISupportInitialize.EndInit
+        End Sub
+
+        Friend Sub Play()
+            If String.IsNullOrEmpty(URL) Then
+                RaiseEvent MediaError(Me, New _WMPOCXEvents_MediaErrorEvent(Nothing))
+            Else
+                RaiseEvent Buffering(Me, New _WMPOCXEvents_BufferingEvent(True))
+                RaiseEvent MediaChange(Me, New _WMPOCXEvents_MediaChangeEvent(URL))
+            End If
+        End Sub
+
+        Public Class Controls
+            Private ReadOnly player As AxWindowsMediaPlayer
+
+            Friend Sub New(ByVal player As AxWindowsMediaPlayer)
+                Me.player = player
+            End Sub
+
+            Public Sub play()
+                player.Play()
+            End Sub
+
+            Public Sub [stop]()
+            End Sub
+        End Class
+    End Class
+End Namespace
