@@ -46,10 +46,10 @@ Namespace AxWMPLib
         Public Property URL As String = ""
         Public Property fullScreen As Boolean
         Public Property OcxState As System.Windows.Forms.AxHost.State
-        Public ReadOnly Property Ctlcontrols As Controls
+        Public ReadOnly Property Ctlcontrols As PlayerControls
 
         Public Sub New()
-            Ctlcontrols = New Controls(Me)
+            Ctlcontrols = New PlayerControls(Me)
         End Sub
 
         Public Sub BeginInit() Implements System.ComponentModel.ISupportInitialize.BeginInit
@@ -67,7 +67,7 @@ Namespace AxWMPLib
             End If
         End Sub
 
-        Public Class Controls
+        Public Class PlayerControls
             Private ReadOnly player As AxWindowsMediaPlayer
 
             Friend Sub New(ByVal player As AxWindowsMediaPlayer)
