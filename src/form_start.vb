@@ -331,11 +331,9 @@ Public Class form_start
 
         'welcome
         If TextBox4.Text = "YES" Then
-            ' The welcome form opens only when info_welcome is exactly "YES"; any other value
-            ' hides it.
+            ' The welcome form opens only when info_welcome is exactly "YES". Any other value
+            ' leaves it as load_db left it, so a DB ERROR message stays on screen.
             form_welcome.Show()
-        Else
-            form_welcome.Hide()
         End If
 
         ' x01 is used as the startup stream. When the database read fails, this is the designer's
