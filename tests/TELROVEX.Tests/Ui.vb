@@ -1,0 +1,24 @@
+Imports System.Reflection
+
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+''' <summary>
+''' Raises a control's own events, and changes the test database with the mariadb client.
+''' </summary>
+Module Ui
+    Sub Raise(ByVal target As Control, ByVal handler As String, ByVal e As EventArgs)
+        target.GetType().GetMethod(handler, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(target, New Object() {e})
+    End Sub
+
+    Sub Sql(ByVal statement As String)
+        Dim p = Process.Start(New ProcessStartInfo("mariadb", "telrovex_exe -e """ & statement & """") With {.UseShellExecute = False})
+        p.WaitForExit()
+        Assert.Equal(0, p.ExitCode)
+    End Sub
+
+    Function FreshStart() As form_start
+        MyProject.Forms.form_start = Nothing
+        MyProject.Forms.form_start.Show()
+        Return MyProject.Forms.form_start
+    End Function
+End Module
