@@ -41,28 +41,10 @@ CREATE TABLE db_radio (
 );
 
 DROP TABLE IF EXISTS db_television;
-CREATE TABLE db_television (
-  channel VARCHAR(255) NOT NULL DEFAULT '',
-  station_name VARCHAR(255) NOT NULL DEFAULT '',
-  genre VARCHAR(255) NOT NULL DEFAULT '',
-  location VARCHAR(255) NOT NULL DEFAULT '',
-  speed VARCHAR(255) NOT NULL DEFAULT '',
-  stream_format VARCHAR(255) NOT NULL DEFAULT '',
-  url_stream VARCHAR(255) NOT NULL DEFAULT '',
-  url_www VARCHAR(255) NOT NULL DEFAULT ''
-);
+CREATE TABLE db_television LIKE db_radio;
 
 DROP TABLE IF EXISTS db_webcam;
-CREATE TABLE db_webcam (
-  channel VARCHAR(255) NOT NULL DEFAULT '',
-  station_name VARCHAR(255) NOT NULL DEFAULT '',
-  genre VARCHAR(255) NOT NULL DEFAULT '',
-  location VARCHAR(255) NOT NULL DEFAULT '',
-  speed VARCHAR(255) NOT NULL DEFAULT '',
-  stream_format VARCHAR(255) NOT NULL DEFAULT '',
-  url_stream VARCHAR(255) NOT NULL DEFAULT '',
-  url_www VARCHAR(255) NOT NULL DEFAULT ''
-);
+CREATE TABLE db_webcam LIKE db_radio;
 
 DROP TABLE IF EXISTS xnet_menu;
 CREATE TABLE xnet_menu (

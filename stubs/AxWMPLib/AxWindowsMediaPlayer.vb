@@ -4,31 +4,15 @@
 Namespace AxWMPLib
 
     Public Class _WMPOCXEvents_BufferingEvent
-        Public Sub New(ByVal start As Boolean)
-            Me.start = start
-        End Sub
-        Public start As Boolean
     End Class
 
     Public Class _WMPOCXEvents_DisconnectEvent
-        Public Sub New(ByVal result As Integer)
-            Me.result = result
-        End Sub
-        Public result As Integer
     End Class
 
     Public Class _WMPOCXEvents_MediaErrorEvent
-        Public Sub New(ByVal pMediaObject As Object)
-            Me.pMediaObject = pMediaObject
-        End Sub
-        Public pMediaObject As Object
     End Class
 
     Public Class _WMPOCXEvents_MediaChangeEvent
-        Public Sub New(ByVal item As Object)
-            Me.item = item
-        End Sub
-        Public item As Object
     End Class
 
     Public Class AxWindowsMediaPlayer
@@ -60,10 +44,10 @@ Namespace AxWMPLib
 
         Friend Sub Play()
             If String.IsNullOrEmpty(URL) Then
-                RaiseEvent MediaError(Me, New _WMPOCXEvents_MediaErrorEvent(Nothing))
+                RaiseEvent MediaError(Me, New _WMPOCXEvents_MediaErrorEvent())
             Else
-                RaiseEvent Buffering(Me, New _WMPOCXEvents_BufferingEvent(True))
-                RaiseEvent MediaChange(Me, New _WMPOCXEvents_MediaChangeEvent(URL))
+                RaiseEvent Buffering(Me, New _WMPOCXEvents_BufferingEvent())
+                RaiseEvent MediaChange(Me, New _WMPOCXEvents_MediaChangeEvent())
             End If
         End Sub
 
