@@ -72,46 +72,40 @@ Public Class ListTests
 
     <Fact>
     Public Sub RadioWithoutTableSaysDisconnectServer()
-        Sql("RENAME TABLE db_radio TO db_radio_off")
-        Try
-            MyProject.Forms.form_db_radio = Nothing
-            MyProject.Forms.form_welcome.Hide()
-            MyProject.Forms.form_welcome.info_txt1.Text = ""
-            Open(MyProject.Forms.form_db_radio)
-            Assert.Equal("DISCONNECT SERVER", MyProject.Forms.form_welcome.info_txt1.Text)
-            Assert.True(MyProject.Forms.form_welcome.Visible)
-        Finally
-            Sql("RENAME TABLE db_radio_off TO db_radio")
-        End Try
+        WithoutTable("db_radio", Sub()
+                                     MyProject.Forms.form_db_radio = Nothing
+                                     MyProject.Forms.form_welcome.Hide()
+                                     MyProject.Forms.form_welcome.info_txt1.Text = ""
+                                     Open(MyProject.Forms.form_db_radio)
+                                     Assert.Equal("DISCONNECT SERVER", MyProject.Forms.form_welcome.info_txt1.Text)
+                                     Assert.True(MyProject.Forms.form_welcome.Visible)
+                                 End Sub)
+    End Sub
+
+    ''' <summary>
+    ''' Opens a list, checks its station names, and plays channel 02 from the list's own menu.
+    ''' </summary>
+    Private Sub PlaysSecondChannel(ByVal list As Form, ByVal names As String(), ByVal station As String, ByVal website As String, ByVal stream As String)
+        Dim start = FreshStart()
+        Dim view = Open(list)
+        Assert.Equal(names, view.Items.Cast(Of ListViewItem).Select(Function(i) i.SubItems(1).Text))
+        Focus(view, "02")
+        view.ContextMenuStrip.Items("menu_db_options_play").PerformClick()
+        Assert.Equal(station, start.info_station_name.Text)
+        Assert.Equal(website, start.info_url_www.Text)
+        Assert.Equal(stream, start.wmp.URL)
+        Assert.True(list.IsDisposed)
     End Sub
 
     <Fact>
     Public Sub TelevisionLoadsAndPlaysChannel()
-        Dim start = FreshStart()
         MyProject.Forms.form_db_television = Nothing
-        Dim f = MyProject.Forms.form_db_television
-        Dim view = Open(f)
-        Assert.Equal({"News TV", "Sport Live"}, view.Items.Cast(Of ListViewItem).Select(Function(i) i.SubItems(1).Text))
-        Focus(view, "02")
-        f.menu_db_options_play.PerformClick()
-        Assert.Equal("Sport Live", start.info_station_name.Text)
-        Assert.Equal("http://sport.tv.example", start.info_url_www.Text)
-        Assert.Equal("http://stream.tv.example/sport.wmv", start.wmp.URL)
-        Assert.True(f.IsDisposed)
+        PlaysSecondChannel(MyProject.Forms.form_db_television, {"News TV", "Sport Live"}, "Sport Live", "http://sport.tv.example", "http://stream.tv.example/sport.wmv")
     End Sub
 
     <Fact>
     Public Sub WebcamLoadsAndPlaysChannel()
-        Dim start = FreshStart()
         MyProject.Forms.form_db_webcam = Nothing
-        Dim f = MyProject.Forms.form_db_webcam
-        Dim view = Open(f)
-        Assert.Equal({"Harbour Cam", "Mountain Cam"}, view.Items.Cast(Of ListViewItem).Select(Function(i) i.SubItems(1).Text))
-        Focus(view, "02")
-        f.menu_db_options_play.PerformClick()
-        Assert.Equal("Mountain Cam", start.info_station_name.Text)
-        Assert.Equal("http://mountain.cam.example", start.info_url_www.Text)
-        Assert.Equal("http://stream.cam.example/mountain.asf", start.wmp.URL)
-        Assert.True(f.IsDisposed)
+        PlaysSecondChannel(MyProject.Forms.form_db_webcam, {"Harbour Cam", "Mountain Cam"}, "Mountain Cam", "http://mountain.cam.example", "http://stream.cam.example/mountain.asf")
     End Sub
 End Class

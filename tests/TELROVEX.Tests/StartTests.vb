@@ -27,15 +27,12 @@ Public Class StartTests
 
     <Fact>
     Public Sub StartupWithoutConfigTableShowsDbError()
-        Sql("RENAME TABLE exe_config TO exe_config_off")
-        Try
-            MyProject.Forms.form_welcome.Hide()
-            MyProject.Forms.form_welcome.info_txt1.Text = ""
-            FreshStart()
-            Assert.Equal("TELROVEX! DB ERROR", MyProject.Forms.form_welcome.info_txt1.Text)
-            Assert.True(MyProject.Forms.form_welcome.Visible)
-        Finally
-            Sql("RENAME TABLE exe_config_off TO exe_config")
-        End Try
+        WithoutTable("exe_config", Sub()
+                                       MyProject.Forms.form_welcome.Hide()
+                                       MyProject.Forms.form_welcome.info_txt1.Text = ""
+                                       FreshStart()
+                                       Assert.Equal("TELROVEX! DB ERROR", MyProject.Forms.form_welcome.info_txt1.Text)
+                                       Assert.True(MyProject.Forms.form_welcome.Visible)
+                                   End Sub)
     End Sub
 End Class

@@ -16,6 +16,18 @@ Module Ui
         Assert.Equal(0, p.ExitCode)
     End Sub
 
+    ''' <summary>
+    ''' Runs the body with the table renamed away, then puts it back.
+    ''' </summary>
+    Sub WithoutTable(ByVal table As String, ByVal body As Action)
+        Sql("RENAME TABLE " & table & " TO " & table & "_off")
+        Try
+            body()
+        Finally
+            Sql("RENAME TABLE " & table & "_off TO " & table)
+        End Try
+    End Sub
+
     Function FreshStart() As form_start
         MyProject.Forms.form_start = Nothing
         MyProject.Forms.form_start.Show()
