@@ -287,6 +287,7 @@ Public Class form_db_webcam
         ' Cleared first so a refresh does not duplicate rows. If the query fails, the list stays
         ' empty.
         db_view.Items.Clear()
+        db_view.ListViewItemSorter = Nothing
 
         Dim server As String = "db-server.example"
         Dim uid As String = "<db_user>"

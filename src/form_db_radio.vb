@@ -29,6 +29,7 @@ Public Class form_db_radio
     Function load_db(ByVal NazwaProgramu As String)
 
         db_view.Items.Clear()
+        db_view.ListViewItemSorter = Nothing
 
         Dim server As String = "mysql.station-list.example"
         Dim user As String = "DB_USER"

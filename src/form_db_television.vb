@@ -286,6 +286,7 @@ Public Class form_db_television
         ' Clearing first means a refresh replaces the list instead of appending to it; if the
         ' query fails, the list stays empty.
         db_view.Items.Clear()
+        db_view.ListViewItemSorter = Nothing
         Dim baza_mysql As New MySqlConnection
         Dim baza_mysql_sql As New MySqlCommand
         Dim baza_mysql_czy_sql As MySqlDataReader

@@ -83,6 +83,40 @@ Public Class ListTests
     End Sub
 
     ''' <summary>
+    ''' Sorts a list by genre, adds a row to its table and refreshes: every row is shown, and a
+    ''' column click still sorts.
+    ''' </summary>
+    Private Sub RefreshAfterSortShowsEveryRow(ByVal list As Form, ByVal refresh As ToolStripItem, ByVal table As String)
+        Dim view = Open(list)
+        Dim count = view.Items.Count
+        Raise(view, "OnColumnClick", New ColumnClickEventArgs(2))
+        Sql("INSERT INTO " & table & " (channel, station_name, genre) VALUES ('09', 'Added', 'Added')")
+        Try
+            refresh.PerformClick()
+        Finally
+            Sql("DELETE FROM " & table & " WHERE channel='09'")
+        End Try
+        Assert.Equal(count + 1, view.Items.Count)
+        Assert.Equal("Added", view.FindItemWithText("09").SubItems(1).Text)
+        Raise(view, "OnColumnClick", New ColumnClickEventArgs(2))
+        Dim genres = view.Items.Cast(Of ListViewItem).Select(Function(i) i.SubItems(2).Text).ToArray()
+        Assert.Equal(genres.OrderByDescending(Function(g) g), genres)
+    End Sub
+
+    <Fact>
+    Public Sub EachListRefreshesAfterColumnClick()
+        MyProject.Forms.form_db_radio = Nothing
+        Dim radio = MyProject.Forms.form_db_radio
+        RefreshAfterSortShowsEveryRow(radio, radio.menu_tools_refresh_list, "db_radio")
+        MyProject.Forms.form_db_television = Nothing
+        Dim television = MyProject.Forms.form_db_television
+        RefreshAfterSortShowsEveryRow(television, television.menu_tools_refresh_list, "db_television")
+        MyProject.Forms.form_db_webcam = Nothing
+        Dim webcam = MyProject.Forms.form_db_webcam
+        RefreshAfterSortShowsEveryRow(webcam, webcam.menu_tools_refresh_list, "db_webcam")
+    End Sub
+
+    ''' <summary>
     ''' Opens a list, checks its station names, and plays channel 02 from the list's own menu.
     ''' </summary>
     Private Sub PlaysSecondChannel(ByVal list As Form, ByVal names As String(), ByVal station As String, ByVal website As String, ByVal stream As String)
