@@ -41,9 +41,9 @@ Public Class form_db_webcam
         Dim strSQL As String
 
         MySqlConnection.ConnectionString = strConnection
-        MySqlConnection.Open()
 
         Try
+            MySqlConnection.Open()
             strSQL = "SELECT * FROM db_webcam WHERE channel=@channel"
             MySqlCommand.Connection = MySqlConnection
             MySqlCommand.CommandText = strSQL
@@ -135,9 +135,9 @@ Public Class form_db_webcam
         Dim strSQL As String
 
         MySqlConnection.ConnectionString = strConnection
-        MySqlConnection.Open()
 
         Try
+            MySqlConnection.Open()
             strSQL = "SELECT * FROM db_webcam WHERE channel=@channel"
             MySqlCommand.Connection = MySqlConnection
             MySqlCommand.CommandText = strSQL
@@ -226,9 +226,9 @@ Public Class form_db_webcam
         Dim strSQL As String
 
         MySqlConnection.ConnectionString = strConnection
-        MySqlConnection.Open()
 
         Try
+            MySqlConnection.Open()
             strSQL = "SELECT * FROM db_webcam WHERE channel=@channel"
             MySqlCommand.Connection = MySqlConnection
             MySqlCommand.CommandText = strSQL
@@ -301,9 +301,9 @@ Public Class form_db_webcam
         Dim objItem As ListViewItem
 
         MySqlConnection.ConnectionString = strConnection
-        MySqlConnection.Open()
 
         Try
+            MySqlConnection.Open()
             strSQL = "SELECT * FROM  db_webcam ORDER BY channel ASC"
             MySqlCommand.Connection = MySqlConnection
             MySqlCommand.CommandText = strSQL

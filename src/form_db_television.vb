@@ -49,9 +49,9 @@ Public Class form_db_television
 
         baza_mysql_sql_polacz = "server=" & host_server_x & ";user id=" & nazwa_users_x & ";password=" & haslo_sql_x & ";database=telrovex_exe"
         baza_mysql.ConnectionString = baza_mysql_sql_polacz 'POŁĄCZ OBIEKTY Z BAZĄ.
-        baza_mysql.Open() 'NAWIĄŻ POŁĄCZENIE!
 
         Try
+            baza_mysql.Open() 'NAWIĄŻ POŁĄCZENIE!
 
             baza_mysql_sql_polacz = "SELECT * FROM db_television WHERE channel=@channel"
             baza_mysql_sql.Connection = baza_mysql
@@ -144,9 +144,9 @@ Public Class form_db_television
 
         baza_mysql_sql_polacz = "server=" & host_server_x & ";user id=" & nazwa_users_x & ";password=" & haslo_sql_x & ";database=telrovex_exe"
         baza_mysql.ConnectionString = baza_mysql_sql_polacz 'POŁĄCZ OBIEKTY Z BAZĄ.
-        baza_mysql.Open() 'NAWIĄŻ POŁĄCZENIE!
 
         Try
+            baza_mysql.Open() 'NAWIĄŻ POŁĄCZENIE!
 
             baza_mysql_sql_polacz = "SELECT * FROM db_television WHERE channel=@channel"
             baza_mysql_sql.Connection = baza_mysql
@@ -227,9 +227,9 @@ Public Class form_db_television
 
         baza_mysql_sql_polacz = "server=" & host_server_x & ";user id=" & nazwa_users_x & ";password=" & haslo_sql_x & ";database=telrovex_exe"
         baza_mysql.ConnectionString = baza_mysql_sql_polacz 'POŁĄCZ OBIEKTY Z BAZĄ.
-        baza_mysql.Open() 'NAWIĄŻ POŁĄCZENIE!
 
         Try
+            baza_mysql.Open() 'NAWIĄŻ POŁĄCZENIE!
 
             baza_mysql_sql_polacz = "SELECT * FROM db_television WHERE channel=@channel"
             baza_mysql_sql.Connection = baza_mysql
@@ -304,9 +304,9 @@ Public Class form_db_television
 
         baza_mysql_sql_polacz = "server=" & host_server_x & ";user id=" & nazwa_users_x & ";password=" & haslo_sql_x & ";database=telrovex_exe"
         baza_mysql.ConnectionString = baza_mysql_sql_polacz 'POŁĄCZ OBIEKTY Z BAZĄ.
-        baza_mysql.Open() 'NAWIĄŻ POŁĄCZENIE!
 
         Try
+            baza_mysql.Open() 'NAWIĄŻ POŁĄCZENIE!
 
             ' Sorting by channel here gives the initial order before any column click.
             baza_mysql_sql_polacz = "SELECT * FROM  db_television ORDER BY channel ASC"

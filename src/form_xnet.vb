@@ -131,10 +131,8 @@ Public Class form_xnet
                                 ";user id=" & strDbName & _
                                 ";password=" & strDbPassword & _
                                 ";database=telrovex_exe"
-        ' Open is outside the Try, so a failure to connect is not handled here and reaches
-        ' form_xnet_Load.
-        cnDb.Open()
         Try
+            cnDb.Open()
             Dim find As MySqlDataReader
             strSql = "SELECT * FROM  xnet_menu WHERE id=1 ORDER BY id"
             cmdDb.Connection = cnDb

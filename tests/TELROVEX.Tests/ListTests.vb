@@ -117,6 +117,32 @@ Public Class ListTests
     End Sub
 
     ''' <summary>
+    ''' With the list's account renamed away, opening the list, a row click, Play Channel and a
+    ''' double-click each report DISCONNECT SERVER instead of throwing.
+    ''' </summary>
+    Private Sub SaysDisconnectServer(ByVal account As String, ByVal list As Func(Of Form))
+        FreshStart()
+        WithoutAccount(account, Sub()
+                                    Dim view = Open(list())
+                                    Assert.Equal("DISCONNECT SERVER", MyProject.Forms.form_welcome.info_txt1.Text)
+                                    Raise(view, "OnClick", EventArgs.Empty)
+                                    view.ContextMenuStrip.Items("menu_db_options_play").PerformClick()
+                                    view = Open(list())
+                                    Raise(view, "OnDoubleClick", EventArgs.Empty)
+                                    Assert.Equal("DISCONNECT SERVER", MyProject.Forms.form_welcome.info_txt1.Text)
+                                    Assert.True(MyProject.Forms.form_welcome.Visible)
+                                End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub TelevisionAndWebcamWithoutServerSayDisconnectServer()
+        MyProject.Forms.form_db_television = Nothing
+        SaysDisconnectServer("telrovex_user", Function() MyProject.Forms.form_db_television)
+        MyProject.Forms.form_db_webcam = Nothing
+        SaysDisconnectServer("<db_user>", Function() MyProject.Forms.form_db_webcam)
+    End Sub
+
+    ''' <summary>
     ''' Opens a list, checks its station names, and plays channel 02 from the list's own menu.
     ''' </summary>
     Private Sub PlaysSecondChannel(ByVal list As Form, ByVal names As String(), ByVal station As String, ByVal website As String, ByVal stream As String)

@@ -14,6 +14,15 @@ Public Class PortalTests
     End Sub
 
     <Fact>
+    Public Sub XnetWithoutServerSaysDbErrorAndHidesTools()
+        MyProject.Forms.form_xnet = Nothing
+        WithoutAccount("<db_user>", Sub() MyProject.Forms.form_xnet.Show())
+        Assert.Equal("TELROVEX! DB ERROR", MyProject.Forms.form_welcome.info_txt1.Text)
+        Assert.False(MyProject.Forms.form_xnet.menu_tools_01.Available)
+        Assert.False(MyProject.Forms.form_xnet.menu_tools_02.Available)
+    End Sub
+
+    <Fact>
     Public Sub XnetToolClickWaitsAndSetsScrollBars()
         MyProject.Forms.form_xnet = Nothing
         Dim f = MyProject.Forms.form_xnet

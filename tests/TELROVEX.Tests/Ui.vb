@@ -28,6 +28,20 @@ Module Ui
         End Try
     End Sub
 
+    ''' <summary>
+    ''' Runs the body with the database account renamed away, so that a new connection fails, then
+    ''' puts it back.
+    ''' </summary>
+    Sub WithoutAccount(ByVal account As String, ByVal body As Action)
+        Sql("RENAME USER '" & account & "'@'%' TO '" & account & "_off'@'%'")
+        MySql.Data.MySqlClient.MySqlConnection.ClearAllPools()
+        Try
+            body()
+        Finally
+            Sql("RENAME USER '" & account & "_off'@'%' TO '" & account & "'@'%'")
+        End Try
+    End Sub
+
     Function FreshStart() As form_start
         MyProject.Forms.form_start = Nothing
         MyProject.Forms.form_start.Show()
