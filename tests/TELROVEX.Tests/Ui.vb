@@ -17,29 +17,29 @@ Module Ui
     End Sub
 
     ''' <summary>
-    ''' Runs the body with the table renamed away, then puts it back.
+    ''' Runs the body with a table or an account renamed away, then puts it back.
     ''' </summary>
-    Sub WithoutTable(ByVal table As String, ByVal body As Action)
-        Sql("RENAME TABLE " & table & " TO " & table & "_off")
+    Private Sub Renamed(ByVal kind As String, ByVal name As String, ByVal away As String, ByVal body As Action)
+        Sql("RENAME " & kind & " " & name & " TO " & away)
         Try
             body()
         Finally
-            Sql("RENAME TABLE " & table & "_off TO " & table)
+            Sql("RENAME " & kind & " " & away & " TO " & name)
         End Try
     End Sub
 
+    Sub WithoutTable(ByVal table As String, ByVal body As Action)
+        Renamed("TABLE", table, table & "_off", body)
+    End Sub
+
     ''' <summary>
-    ''' Runs the body with the database account renamed away, so that a new connection fails, then
-    ''' puts it back.
+    ''' With the account renamed away, a new connection fails; pooled ones are dropped first.
     ''' </summary>
     Sub WithoutAccount(ByVal account As String, ByVal body As Action)
-        Sql("RENAME USER '" & account & "'@'%' TO '" & account & "_off'@'%'")
-        MySql.Data.MySqlClient.MySqlConnection.ClearAllPools()
-        Try
-            body()
-        Finally
-            Sql("RENAME USER '" & account & "_off'@'%' TO '" & account & "'@'%'")
-        End Try
+        Renamed("USER", "'" & account & "'@'%'", "'" & account & "_off'@'%'", Sub()
+                                                                                   MySql.Data.MySqlClient.MySqlConnection.ClearAllPools()
+                                                                                   body()
+                                                                               End Sub)
     End Sub
 
     Function FreshStart() As form_start
