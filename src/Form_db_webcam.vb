@@ -15,14 +15,15 @@ Public Class form_db_webcam
     End Sub
 
     Private Sub menu_db_options_play_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles menu_db_options_play.Click
-        ' The message only informs; the lookup below still runs, with dane keeping the value from
-        ' any earlier pick.
         If db_view.Items.Count = 0 Then
             form_welcome.panel_bg_info.Visible = True
             form_welcome.info_head.Text = "INFORMATION:"
             form_welcome.info_txt1.Text = "LIST IS BLANK"
             form_welcome.Show()
         End If
+        ' A blank list, or one where no row has focus yet (as after a refresh), has no channel to
+        ' play, so the handler stops before the lookup.
+        If db_view.FocusedItem Is Nothing Then Exit Sub
 
         If db_view.Items.Count <> 0 Then
             ' The item Text is the channel column, because load_db adds channel as the item and
@@ -47,8 +48,6 @@ Public Class form_db_webcam
             strSQL = "SELECT * FROM db_webcam WHERE channel=@channel"
             MySqlCommand.Connection = MySqlConnection
             MySqlCommand.CommandText = strSQL
-            ' If no row has been picked yet, dane is Nothing, so an empty string is sent and the
-            ' parameter always has a value.
             MySqlCommand.Parameters.AddWithValue("@channel", If(dane, ""))
             MySqlDataReader = MySqlCommand.ExecuteReader()
 
@@ -75,14 +74,13 @@ Public Class form_db_webcam
             form_welcome.info_head.Text = "INFORMATION:"
             form_welcome.info_txt1.Text = "DISCONNECT SERVER"
             form_welcome.Show()
+            Exit Sub
         Finally
             If MySqlConnection.State <> ConnectionState.Closed Then
                 MySqlConnection.Close()
             End If
         End Try
 
-        ' This runs after the Try, so when the query throws, form_start gets whatever the
-        ' TextBoxes already held.
         form_start.info_channel.Text = TextBox1.Text
         form_start.info_station_name.Text = TextBox2.Text
         form_start.info_url_www.Text = TextBox8.Text
@@ -253,6 +251,7 @@ Public Class form_db_webcam
             form_welcome.info_head.Text = "INFORMATION:"
             form_welcome.info_txt1.Text = "DISCONNECT SERVER"
             form_welcome.Show()
+            Exit Sub
         Finally
             If MySqlConnection.State <> ConnectionState.Closed Then
                 MySqlConnection.Close()

@@ -170,6 +170,7 @@ Public Class form_db_radio
             form_welcome.info_head.Text = "INFORMATION:"
             form_welcome.info_txt1.Text = "DISCONNECT SERVER"
             form_welcome.Show()
+            Exit Sub
         Finally
             If sqlConnection1.State <> ConnectionState.Closed Then
                 sqlConnection1.Close()
@@ -177,8 +178,6 @@ Public Class form_db_radio
         End Try
 
 
-        ' This runs after the Try even when the query failed, so the player gets whatever the
-        ' hidden boxes already held.
         form_start.info_channel.Text = TextBox1.Text
         form_start.info_station_name.Text = TextBox2.Text
         form_start.info_url_www.Text = TextBox8.Text
@@ -287,6 +286,10 @@ Public Class form_db_radio
 
         End If
 
+        ' A blank list, or one where no row has focus yet (as after a refresh), has no channel to
+        ' play, so the handler stops before the lookup.
+        If db_view.FocusedItem Is Nothing Then Exit Sub
+
         If db_view.Items.Count <> 0 Then
             dane = db_view.FocusedItem.Text
         End If
@@ -338,6 +341,7 @@ Public Class form_db_radio
             form_welcome.info_head.Text = "INFORMATION:"
             form_welcome.info_txt1.Text = "DISCONNECT SERVER"
             form_welcome.Show()
+            Exit Sub
         Finally
             If sqlConnection1.State <> ConnectionState.Closed Then
                 sqlConnection1.Close()

@@ -29,6 +29,9 @@ Public Class form_db_television
             form_welcome.info_txt1.Text = "LIST IS BLANK"
             form_welcome.Show()
         End If
+        ' A blank list, or one where no row has focus yet (as after a refresh), has no channel to
+        ' play, so the handler stops before the lookup.
+        If db_view.FocusedItem Is Nothing Then Exit Sub
         If db_view.Items.Count <> 0 Then
             dane = db_view.FocusedItem.Text
         End If
@@ -85,6 +88,7 @@ Public Class form_db_television
             form_welcome.info_head.Text = "INFORMATION:"
             form_welcome.info_txt1.Text = "DISCONNECT SERVER"
             form_welcome.Show()
+            Exit Sub
         Finally
             ' The connection closes whether or not the query threw.
             If baza_mysql.State <> ConnectionState.Closed Then
@@ -254,6 +258,7 @@ Public Class form_db_television
             form_welcome.info_head.Text = "INFORMATION:"
             form_welcome.info_txt1.Text = "DISCONNECT SERVER"
             form_welcome.Show()
+            Exit Sub
         Finally
             If baza_mysql.State <> ConnectionState.Closed Then
                 baza_mysql.Close()

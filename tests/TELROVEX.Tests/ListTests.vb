@@ -26,12 +26,29 @@ Public Class ListTests
         Assert.Equal("WMA", f.info_stream_format.Text)
     End Sub
 
+    ''' <summary>
+    ''' Play Channel on a blank list, then on a refreshed list where no row has focus, leaves the
+    ''' list open and the player as it was.
+    ''' </summary>
+    Private Sub PlayNeedsFocusedRow(ByVal view As ListView, ByVal refresh As ToolStripItem, ByVal start As form_start)
+        Dim url = start.wmp.URL
+        view.Items.Clear()
+        view.ContextMenuStrip.Items("menu_db_options_play").PerformClick()
+        Assert.Equal("LIST IS BLANK", MyProject.Forms.form_welcome.info_txt1.Text)
+        refresh.PerformClick()
+        view.ContextMenuStrip.Items("menu_db_options_play").PerformClick()
+        Assert.Equal(url, start.wmp.URL)
+        Assert.False(view.FindForm().IsDisposed)
+    End Sub
+
     <Fact>
     Public Sub RadioPlayChannelAndDoubleClickHandStationToPlayer()
         Dim start = FreshStart()
         MyProject.Forms.form_db_radio = Nothing
         Dim f = MyProject.Forms.form_db_radio
-        Focus(Open(f), "03")
+        Dim list = Open(f)
+        PlayNeedsFocusedRow(list, f.menu_tools_refresh_list, start)
+        Focus(list, "03")
         f.menu_db_options_play.PerformClick()
         Assert.Equal("03", start.info_channel.Text)
         Assert.Equal("Classic Hall", start.info_station_name.Text)
@@ -117,18 +134,22 @@ Public Class ListTests
     End Sub
 
     ''' <summary>
-    ''' With the list's account renamed away, opening the list, a row click, Play Channel and a
-    ''' double-click each report DISCONNECT SERVER instead of throwing.
+    ''' With the list's account renamed away after the list has loaded, a row click, Play Channel
+    ''' and a double-click run without throwing, and opening the list again reports DISCONNECT
+    ''' SERVER.
     ''' </summary>
     Private Sub SaysDisconnectServer(ByVal account As String, ByVal list As Func(Of Form))
         FreshStart()
+        Dim view = Open(list())
+        Focus(view, "02")
         WithoutAccount(account, Sub()
-                                    Dim view = Open(list())
-                                    Assert.Equal("DISCONNECT SERVER", MyProject.Forms.form_welcome.info_txt1.Text)
                                     Raise(view, "OnClick", EventArgs.Empty)
                                     view.ContextMenuStrip.Items("menu_db_options_play").PerformClick()
                                     view = Open(list())
                                     Raise(view, "OnDoubleClick", EventArgs.Empty)
+                                    list().Close()
+                                    MyProject.Forms.form_welcome.info_txt1.Text = ""
+                                    Open(list())
                                     Assert.Equal("DISCONNECT SERVER", MyProject.Forms.form_welcome.info_txt1.Text)
                                     Assert.True(MyProject.Forms.form_welcome.Visible)
                                 End Sub)
@@ -145,10 +166,11 @@ Public Class ListTests
     ''' <summary>
     ''' Opens a list, checks its station names, and plays channel 02 from the list's own menu.
     ''' </summary>
-    Private Sub PlaysSecondChannel(ByVal list As Form, ByVal names As String(), ByVal station As String, ByVal website As String, ByVal stream As String)
+    Private Sub PlaysSecondChannel(ByVal list As Form, ByVal refresh As ToolStripItem, ByVal names As String(), ByVal station As String, ByVal website As String, ByVal stream As String)
         Dim start = FreshStart()
         Dim view = Open(list)
         Assert.Equal(names, view.Items.Cast(Of ListViewItem).Select(Function(i) i.SubItems(1).Text))
+        PlayNeedsFocusedRow(view, refresh, start)
         Focus(view, "02")
         view.ContextMenuStrip.Items("menu_db_options_play").PerformClick()
         Assert.Equal(station, start.info_station_name.Text)
@@ -160,12 +182,12 @@ Public Class ListTests
     <Fact>
     Public Sub TelevisionLoadsAndPlaysChannel()
         MyProject.Forms.form_db_television = Nothing
-        PlaysSecondChannel(MyProject.Forms.form_db_television, {"News TV", "Sport Live"}, "Sport Live", "http://sport.tv.example", "http://stream.tv.example/sport.wmv")
+        PlaysSecondChannel(MyProject.Forms.form_db_television, MyProject.Forms.form_db_television.menu_tools_refresh_list, {"News TV", "Sport Live"}, "Sport Live", "http://sport.tv.example", "http://stream.tv.example/sport.wmv")
     End Sub
 
     <Fact>
     Public Sub WebcamLoadsAndPlaysChannel()
         MyProject.Forms.form_db_webcam = Nothing
-        PlaysSecondChannel(MyProject.Forms.form_db_webcam, {"Harbour Cam", "Mountain Cam"}, "Mountain Cam", "http://mountain.cam.example", "http://stream.cam.example/mountain.asf")
+        PlaysSecondChannel(MyProject.Forms.form_db_webcam, MyProject.Forms.form_db_webcam.menu_tools_refresh_list, {"Harbour Cam", "Mountain Cam"}, "Mountain Cam", "http://mountain.cam.example", "http://stream.cam.example/mountain.asf")
     End Sub
 End Class
