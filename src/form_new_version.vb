@@ -15,7 +15,7 @@ Public Class form_new_version
         Dim Webclient1 As New Net.WebClient
 
         With save_file
-            .InitialDirectory = Reflection.Assembly.GetExecutingAssembly.Location
+            .InitialDirectory = IO.Path.GetDirectoryName(Reflection.Assembly.GetExecutingAssembly.Location)
             .Filter = "TELROVEX! Install|TELROVEX.exe"
             .FilterIndex = 1
             .RestoreDirectory = True
