@@ -102,7 +102,7 @@ Public Class form_db_webcam
         form_go.Show()
     End Sub
 
-    Private Sub menu_options_load_db_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles menu_tools_refresh_list.Click
+    Private Sub menu_tools_refresh_list_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles menu_tools_refresh_list.Click
         load_db(1)
     End Sub
 

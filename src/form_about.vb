@@ -1,14 +1,14 @@
 Public NotInheritable Class form_about
 
 #Region "Load"
-    Private Sub form_welcome_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub form_about_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Version.Text = System.String.Format(Version.Text, My.Application.Info.Version.Major, My.Application.Info.Version.Minor, My.Application.Info.Version.Build, My.Application.Info.Version.Revision)
         Copyright.Text = My.Application.Info.Copyright
     End Sub
 #End Region
 
 #Region "Click"
-    Private Sub form_welcome_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Click
+    Private Sub form_about_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Click
         Me.Close()
     End Sub
 

@@ -11,7 +11,7 @@ Public Class form_db_radio
     ''' </summary>
     Public dane As String 
 
-    Private Sub menu_tools_view_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles menu_tools_refresh_list.Click
+    Private Sub menu_tools_refresh_list_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles menu_tools_refresh_list.Click
         load_db(1)
     End Sub
 
@@ -275,7 +275,7 @@ Public Class form_db_radio
     ''' <summary>
     ''' Same lookup and hand-off as a double-click on a row.
     ''' </summary>
-    Private Sub PlayChannelToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles menu_db_options_play.Click
+    Private Sub menu_db_options_play_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles menu_db_options_play.Click
 
         If db_view.Items.Count = 0 Then
 

@@ -5,7 +5,7 @@ Public Class form_start
     Public dane As String
 
     'wyjscie
-    Private Sub ExitToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles menu_telrovex_exit.Click
+    Private Sub menu_telrovex_exit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles menu_telrovex_exit.Click
         Application.Exit()
     End Sub
 
@@ -91,7 +91,7 @@ Public Class form_start
     End Sub
 
     'menu tray - show telrovex!
-    Private Sub TELROVEXShowToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles menu_notify_icon_show.Click
+    Private Sub menu_notify_icon_show_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles menu_notify_icon_show.Click
         ' The show and hide tray items are kept mutually exclusive. This handler and the
         ' double-click handler must stay in step.
         Me.Show()
@@ -102,7 +102,7 @@ Public Class form_start
     End Sub
 
     'menu tray - hide telrovex!
-    Private Sub TELROVEXHideToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles menu_notify_icon_hide.Click
+    Private Sub menu_notify_icon_hide_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles menu_notify_icon_hide.Click
         ' Hiding keeps the tray icon and playback running. Only Application.Exit ends the program.
         Me.Hide()
         menu_notify_icon_hide.Enabled = False
@@ -110,7 +110,7 @@ Public Class form_start
     End Sub
 
     'menu tray - exit telrovex!
-    Private Sub TELROVEXExitToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles menu_notify_icon_exit.Click
+    Private Sub menu_notify_icon_exit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles menu_notify_icon_exit.Click
         Application.Exit()
     End Sub
 
@@ -177,12 +177,12 @@ Public Class form_start
     End Sub
 
     'menu telrovex? - x-net
-    Private Sub menu_notify_icon_net_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles menu_notify_icon_xnet.Click
+    Private Sub menu_notify_icon_xnet_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles menu_notify_icon_xnet.Click
         form_xnet.Show()
     End Sub
 
     'menu telrovex? main link
-    Private Sub menu_notify_icon_www_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles menu_notify_icon_go.Click
+    Private Sub menu_notify_icon_go_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles menu_notify_icon_go.Click
         form_go.Show()
     End Sub
 
@@ -206,7 +206,7 @@ Public Class form_start
     End Sub
 
     'menu tools - x-net
-    Private Sub menu_tools_net_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles menu_tools_xnet.Click
+    Private Sub menu_tools_xnet_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles menu_tools_xnet.Click
         form_xnet.Show()
     End Sub
 
