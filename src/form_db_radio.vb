@@ -39,14 +39,10 @@ Public Class form_db_radio
         Dim cmd As New MySqlCommand
         Dim sqlInsert As String
 
-        Dim username As String = user
-        Dim dbpass As String = password
-        Dim databasename As String = server
-
         sqlConnection1.ConnectionString = _
-                "server=" + databasename + _
-               ";user id=" + username + _
-               ";password=" + dbpass + _
+                "server=" + server + _
+               ";user id=" + user + _
+               ";password=" + password + _
                ";database=telrovex_exe"
 
         Try
@@ -128,14 +124,10 @@ Public Class form_db_radio
         Dim cmd As New MySqlCommand
         Dim sqlInsert As String
 
-        Dim username As String = user
-        Dim dbpass As String = password
-        Dim databasename As String = server
-
         sqlConnection1.ConnectionString = _
-                "server=" + databasename + _
-               ";user id=" + username + _
-               ";password=" + dbpass + _
+                "server=" + server + _
+               ";user id=" + user + _
+               ";password=" + password + _
                ";database=telrovex_exe"
 
         Try
@@ -215,14 +207,10 @@ Public Class form_db_radio
         Dim cmd As New MySqlCommand
         Dim sqlInsert As String
 
-        Dim username As String = user
-        Dim dbpass As String = password
-        Dim databasename As String = server
-
         sqlConnection1.ConnectionString = _
-                "server=" + databasename + _
-               ";user id=" + username + _
-               ";password=" + dbpass + _
+                "server=" + server + _
+               ";user id=" + user + _
+               ";password=" + password + _
                ";database=telrovex_exe"
 
         Try
@@ -302,14 +290,10 @@ Public Class form_db_radio
         Dim cmd As New MySqlCommand
         Dim sqlInsert As String
 
-        Dim username As String = user
-        Dim dbpass As String = password
-        Dim databasename As String = server
-
         sqlConnection1.ConnectionString = _
-                "server=" + databasename + _
-               ";user id=" + username + _
-               ";password=" + dbpass + _
+                "server=" + server + _
+               ";user id=" + user + _
+               ";password=" + password + _
                ";database=telrovex_exe"
 
         Try

@@ -44,13 +44,9 @@ Public Class form_db_television
         Dim nazwa_users As String = "telrovex_user"       'USER
         Dim haslo_sql As String = "<password>"        'PASS
 
-        Dim nazwa_users_x As String = nazwa_users
-        Dim haslo_sql_x As String = haslo_sql
-        Dim host_server_x As String = host_server
-
         Dim baza_mysql_sql_polacz As String
 
-        baza_mysql_sql_polacz = "server=" & host_server_x & ";user id=" & nazwa_users_x & ";password=" & haslo_sql_x & ";database=telrovex_exe"
+        baza_mysql_sql_polacz = "server=" & host_server & ";user id=" & nazwa_users & ";password=" & haslo_sql & ";database=telrovex_exe"
         baza_mysql.ConnectionString = baza_mysql_sql_polacz 'POŁĄCZ OBIEKTY Z BAZĄ.
 
         Try
@@ -140,13 +136,9 @@ Public Class form_db_television
         Dim nazwa_users As String = "telrovex_user"       'USER
         Dim haslo_sql As String = "<password>"        'PASS
 
-        Dim nazwa_users_x As String = nazwa_users
-        Dim haslo_sql_x As String = haslo_sql
-        Dim host_server_x As String = host_server
-
         Dim baza_mysql_sql_polacz As String
 
-        baza_mysql_sql_polacz = "server=" & host_server_x & ";user id=" & nazwa_users_x & ";password=" & haslo_sql_x & ";database=telrovex_exe"
+        baza_mysql_sql_polacz = "server=" & host_server & ";user id=" & nazwa_users & ";password=" & haslo_sql & ";database=telrovex_exe"
         baza_mysql.ConnectionString = baza_mysql_sql_polacz 'POŁĄCZ OBIEKTY Z BAZĄ.
 
         Try
@@ -223,13 +215,9 @@ Public Class form_db_television
         Dim nazwa_users As String = "telrovex_user"       'USER
         Dim haslo_sql As String = "<password>"        'PASS
 
-        Dim nazwa_users_x As String = nazwa_users
-        Dim haslo_sql_x As String = haslo_sql
-        Dim host_server_x As String = host_server
-
         Dim baza_mysql_sql_polacz As String
 
-        baza_mysql_sql_polacz = "server=" & host_server_x & ";user id=" & nazwa_users_x & ";password=" & haslo_sql_x & ";database=telrovex_exe"
+        baza_mysql_sql_polacz = "server=" & host_server & ";user id=" & nazwa_users & ";password=" & haslo_sql & ";database=telrovex_exe"
         baza_mysql.ConnectionString = baza_mysql_sql_polacz 'POŁĄCZ OBIEKTY Z BAZĄ.
 
         Try
@@ -301,13 +289,9 @@ Public Class form_db_television
         Dim nazwa_users As String = "telrovex_user"       'USER
         Dim haslo_sql As String = "<password>"        'PASS
 
-        Dim nazwa_users_x As String = nazwa_users
-        Dim haslo_sql_x As String = haslo_sql
-        Dim host_server_x As String = host_server
-
         Dim baza_mysql_sql_polacz As String
 
-        baza_mysql_sql_polacz = "server=" & host_server_x & ";user id=" & nazwa_users_x & ";password=" & haslo_sql_x & ";database=telrovex_exe"
+        baza_mysql_sql_polacz = "server=" & host_server & ";user id=" & nazwa_users & ";password=" & haslo_sql & ";database=telrovex_exe"
         baza_mysql.ConnectionString = baza_mysql_sql_polacz 'POŁĄCZ OBIEKTY Z BAZĄ.
 
         Try

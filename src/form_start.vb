@@ -233,20 +233,11 @@ Public Class form_start
         Dim cmd_sql As New MySqlCommand
         Dim sql_reader As MySqlDataReader
 
-        Dim db_name As String = user
-        Dim db_pass As String = pass
-        Dim db_info_server As String = info_server
-
         'connection
         Dim cn_sql As New MySqlConnection()
 
-        'user
-        Dim db_user As String
-
         'stworzenie connection stringu
-        db_user = "server=" & db_info_server & ";user id=" & db_name & ";password=" & db_pass & ";database=telrovex_exe"
-        ' Krok 2. Tworze connection stringu
-        cn_sql.ConnectionString = db_user
+        cn_sql.ConnectionString = "server=" & info_server & ";user id=" & user & ";password=" & pass & ";database=telrovex_exe"
 
         'poniewaz nie jestesmy pewni czy wystapi blad polaczenia
         'wypakowujemy to do bloku try

@@ -117,18 +117,16 @@ Public Class form_xnet
     ''' change the query. Returns no value.
     ''' </summary>
     Function load_db2(ByVal NazwaProgramu As String)
-        Dim strConnString As String = "db.portal.example"
+        Dim strServer As String = "db.portal.example"
         Dim strDbUserName As String = "<db_user>"
         Dim strDbPassword As String = "<db_password>"
         Dim cnDb As MySqlConnection
         Dim cmdDb As MySqlCommand
-        Dim strSql, strServer, strDbName As String
-        ' The user name is sent as "user id"; the database name is fixed below as telrovex_exe.
-        strDbName = strDbUserName : strDbPassword = strDbPassword : strServer = strConnString
+        Dim strSql As String
         cnDb = New MySqlConnection
         cmdDb = New MySqlCommand
         cnDb.ConnectionString = "server=" & strServer & _
-                                ";user id=" & strDbName & _
+                                ";user id=" & strDbUserName & _
                                 ";password=" & strDbPassword & _
                                 ";database=telrovex_exe"
         Try
