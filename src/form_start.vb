@@ -242,17 +242,17 @@ Public Class form_start
         'poniewaz nie jestesmy pewni czy wystapi blad polaczenia
         'wypakowujemy to do bloku try
         Try
-            ' Krok 3. Open connection 
+            ' Open connection 
             cn_sql.Open()
-            ' Krok 1. Tworzymy kwere i dostosowujemy do potrzeb
+            ' Tworzymy kwere i dostosowujemy do potrzeb
             query = "SELECT * FROM  exe_config WHERE id=1 ORDER BY id"
-            ' Krok 2. Przypisujemy do connection string query
+            ' Przypisujemy do connection string query
             cmd_sql.Connection = cn_sql
-            ' Krok 3. Przypisujemy do command text query
+            ' Przypisujemy do command text query
             cmd_sql.CommandText = query
-            ' Krok 4. Executujemy query
+            ' Executujemy query
             sql_reader = cmd_sql.ExecuteReader
-            ' Krok 5. Wyciagamy dane
+            ' Wyciagamy dane
             While sql_reader.Read()
 
                 ' The query selects id=1, so normally one row is read. If several rows come back,
