@@ -37,7 +37,7 @@ Public Class form_db_radio
 
         Dim sqlConnection1 As New MySqlConnection
         Dim cmd As New MySqlCommand
-        Dim sqlInsert As String
+        Dim sqlQuery As String
 
         sqlConnection1.ConnectionString = _
                 "server=" + server + _
@@ -52,10 +52,10 @@ Public Class form_db_radio
 
             ' The query sorts by channel, which sets the order shown until a column header is
             ' clicked.
-            sqlInsert = "SELECT * FROM  db_radio ORDER BY channel ASC"
+            sqlQuery = "SELECT * FROM  db_radio ORDER BY channel ASC"
 
             cmd.Connection = sqlConnection1
-            cmd.CommandText = sqlInsert
+            cmd.CommandText = sqlQuery
             d = cmd.ExecuteReader()
             Do While d.Read
 
@@ -122,7 +122,7 @@ Public Class form_db_radio
 
         Dim sqlConnection1 As New MySqlConnection
         Dim cmd As New MySqlCommand
-        Dim sqlInsert As String
+        Dim sqlQuery As String
 
         sqlConnection1.ConnectionString = _
                 "server=" + server + _
@@ -135,10 +135,10 @@ Public Class form_db_radio
 
             Dim d As MySqlDataReader
 
-            sqlInsert = "SELECT * FROM db_radio WHERE channel=@channel"
+            sqlQuery = "SELECT * FROM db_radio WHERE channel=@channel"
 
             cmd.Connection = sqlConnection1
-            cmd.CommandText = sqlInsert
+            cmd.CommandText = sqlQuery
             ' The channel is sent as a parameter rather than pasted into the SQL text.
             cmd.Parameters.AddWithValue("@channel", dane)
             d = cmd.ExecuteReader()
@@ -205,7 +205,7 @@ Public Class form_db_radio
 
         Dim sqlConnection1 As New MySqlConnection
         Dim cmd As New MySqlCommand
-        Dim sqlInsert As String
+        Dim sqlQuery As String
 
         sqlConnection1.ConnectionString = _
                 "server=" + server + _
@@ -218,10 +218,10 @@ Public Class form_db_radio
 
             Dim d As MySqlDataReader
 
-            sqlInsert = "SELECT * FROM db_radio WHERE channel=@channel"
+            sqlQuery = "SELECT * FROM db_radio WHERE channel=@channel"
 
             cmd.Connection = sqlConnection1
-            cmd.CommandText = sqlInsert
+            cmd.CommandText = sqlQuery
             cmd.Parameters.AddWithValue("@channel", dane)
             d = cmd.ExecuteReader()
             Do While d.Read
@@ -288,7 +288,7 @@ Public Class form_db_radio
 
         Dim sqlConnection1 As New MySqlConnection
         Dim cmd As New MySqlCommand
-        Dim sqlInsert As String
+        Dim sqlQuery As String
 
         sqlConnection1.ConnectionString = _
                 "server=" + server + _
@@ -301,10 +301,10 @@ Public Class form_db_radio
 
             Dim d As MySqlDataReader
 
-            sqlInsert = "SELECT * FROM db_radio WHERE channel=@channel"
+            sqlQuery = "SELECT * FROM db_radio WHERE channel=@channel"
 
             cmd.Connection = sqlConnection1
-            cmd.CommandText = sqlInsert
+            cmd.CommandText = sqlQuery
             cmd.Parameters.AddWithValue("@channel", dane)
             d = cmd.ExecuteReader()
             Do While d.Read
