@@ -19,7 +19,7 @@ Public Class form_xnet
     Private Sub menu_telrovex_exit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles menu_telrovex_exit.Click
         Me.Close()
     End Sub
-    '* gdy za³adowana 
+    '* gdy załadowana 
     Private Sub web_net_DocumentCompleted(ByVal sender As System.Object, ByVal e As System.Windows.Forms.WebBrowserDocumentCompletedEventArgs) Handles web_net.DocumentCompleted
         ' Hides the wait label that the tool click handlers show.
         info_please_wait_web.Visible = False
